@@ -57,8 +57,8 @@ Public Class frmDesktopBackground
 
     ''' <summary>
     ''' Every picture handler below has this same shape and differs only in the file name. The file
-    ''' must exist in the folder when clicked; the button image comes from the form resources, not
-    ''' from this file.
+    ''' must exist in the folder when clicked, else the call fails and a message names the path; the
+    ''' button image comes from the form resources, not from this file.
     ''' </summary>
     Private Sub btnAidsVirus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAidsVirus.Click
         Dim MyFile As String
@@ -67,14 +67,14 @@ Public Class frmDesktopBackground
         ' edition\wallpaper\aidsvirus.bmp".
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "aidsvirus.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnbraincancer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbraincancer.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "braincancer.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
 
     End Sub
 
@@ -82,35 +82,35 @@ Public Class frmDesktopBackground
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "brainmri.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnbrainneurons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbrainneurons.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "brainneurons.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnbrainspinalcord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbrainspinalcord.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "brainspinalcord.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnchestxray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnchestxray.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "chestxray.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnfluvirus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfluvirus.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "fluvirus.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
 
     End Sub
 
@@ -120,56 +120,56 @@ Public Class frmDesktopBackground
         ' The file name follows the control name, not the "heart in sand" caption, so renaming the
         ' caption needs no file change.
         MyFile = "heart1.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnheartangiogram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnheartangiogram.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "heartangiogram.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnhennapainted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhennapainted.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "hennapainted.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnhomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhomer.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "homer.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnhumanbrain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhumanbrain.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "humanbrain.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnhumanhost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhumanhost.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "humanhost.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btninfluenzafears_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btninfluenzafears.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "influenzafears.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnlungtumor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlungtumor.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "lungtumor.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnmalariaparisites_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmalariaparisites.Click
@@ -178,63 +178,63 @@ Public Class frmDesktopBackground
         ' The file is spelled "malariaparasites.bmp" although the control is btnmalariaparisites.
         ' The string here, not the control name, must match the file on disk.
         MyFile = "malariaparasites.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnmosquito_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnmosquito.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "mosquito.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnplaguebacteria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnplaguebacteria.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "plaguebacteria.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnplaguepainting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnplaguepainting.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "plaguepainting.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnratflea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnratflea.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "ratflea.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnskincancerprevention_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnskincancerprevention.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "skincancerprevention.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnspanishfluvirus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnspanishfluvirus.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "spanishfluvirus.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btnsunlight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsunlight.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "sunlight.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub btntonguepapillae_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btntonguepapillae.Click
         Dim MyFile As String
         Const Dir$ = "c:\share\kids netlinks medical edition\wallpaper\"
         MyFile = "tonguepapillae.bmp"
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE)
+        If SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, Dir$ & MyFile$, SPIF_UPDATEINIFILE) = 0 Then MsgBox("The wallpaper could not be set from " & Dir$ & MyFile$)
     End Sub
 
     Private Sub frmDesktopBackground_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
